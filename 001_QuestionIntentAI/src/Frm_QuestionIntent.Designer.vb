@@ -96,7 +96,7 @@ Partial Class Frm_QuestionIntent
         ' Frm_QuestionIntent
         ' 
         AutoScaleDimensions = New SizeF(10F, 25F)
-        AutoScaleMode = AutoScaleMode.Font
+        AutoScaleMode = AutoScaleMode.None
         ClientSize = New Size(800, 450)
         Controls.Add(Btn_PrintItems)
         Controls.Add(Btn_ListItems)
