@@ -1,5 +1,3 @@
-Imports System.ComponentModel
-
 Public Class Frm_QuestionIntent
 
     ''' <summary>
