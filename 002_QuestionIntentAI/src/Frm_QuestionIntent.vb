@@ -1,10 +1,10 @@
 Public Class Frm_QuestionIntent
     Private Async Sub Btn_HowMany_Click(ByVal sender As System.Object, _
               ByVal e As System.EventArgs) Handles Btn_HowMany.Click
-        Dim ai As New AIQuestionClassifier()
+        Dim classifier As New AIQuestionClassifier()
         ' Await keeps the window responsive while classifying and resumes on the UI thread, so
         ' Txt_Answer can be set afterwards.
-        Dim intent = Await ai.ClassifyQuestionAsync(Txt_Question.Text)
+        Dim intent = Await classifier.ClassifyQuestionAsync(Txt_Question.Text)
         Select Case intent
             Case AIQuestionClassifier.QuestionIntent.HowMany
                 ' Count logic
